@@ -1,0 +1,62 @@
+Partial Class fmConfig
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents tabeMailSetup As System.Windows.Forms.TabPage
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents tabMainFields As System.Windows.Forms.TabPage
+    Friend WithEvents tabOtherFields As System.Windows.Forms.TabPage
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+
+    Friend WithEvents Cancel_Button As System.Windows.Forms.Button
+    Friend WithEvents OK_Button As System.Windows.Forms.Button
+    Friend WithEvents FieldMappingsTableAdapter As WebMail2Contact.WebMail2ContactDataSetTableAdapters.FieldMappingsTableAdapter
+    Friend WithEvents lbContactStoreIDs As System.Windows.Forms.ListBox
+    Friend WithEvents lbContactEntryIDs As System.Windows.Forms.ListBox
+    Friend WithEvents FieldMappingsBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents UserFieldName9TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents UserFieldName8TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents UserFieldName7TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents UserFieldName6TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents UserFieldName5TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents UserFieldName4TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents UserFieldName3TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents UserFieldName2TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents UserFieldName1TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents ContactFolderStoreIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ContactFolderEntryIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents UserFieldOutlookMap0ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents UserFieldOutlookMap9ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents UserFieldOutlookMap8ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents UserFieldOutlookMap7ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents UserFieldOutlookMap6ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents UserFieldOutlookMap5ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents UserFieldOutlookMap4ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents UserFieldOutlookMap3ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents UserFieldOutlookMap2ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents UserFieldOutlookMap1ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents UserFieldName0TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents SubjectTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FromEmailTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents EMailFolderEntryIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents EMailFolderStoreIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents lbeMailStoreIDs As System.Windows.Forms.ListBox
+    Friend WithEvents lbeMailEntryIds As System.Windows.Forms.ListBox
+    Friend WithEvents BindingNavigator1 As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorCountItem1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem1 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SaveToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ProfileNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents lbContactNames As System.Windows.Forms.ListBox
+    Friend WithEvents tabFolders As System.Windows.Forms.TabPage
+    Friend WithEvents WebMail2ContactDataSet As WebMail2Contact.WebMail2ContactDataSet
+End Class
