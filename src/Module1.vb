@@ -127,7 +127,7 @@ Module Module1
 6:
             Dim DBPath As String = System.AppDomain.CurrentDomain.BaseDirectory
 7:
-            DBPath = DBPath.Substring(0, DBPath.LastIndexOf("\"))
+            DBPath = DBPath.Substring(0, DBPath.LastIndexOf(IO.Path.DirectorySeparatorChar))
 8:
 
             DBPath = DBPath & "\WebMailToContact.mdb"
@@ -527,7 +527,7 @@ Module Module1
 6:
             Dim DBPath As String = System.AppDomain.CurrentDomain.BaseDirectory
 7:
-            DBPath = DBPath.Substring(0, DBPath.LastIndexOf("\"))
+            DBPath = DBPath.Substring(0, DBPath.LastIndexOf(IO.Path.DirectorySeparatorChar))
 8:
 
             DBPath = DBPath & "\WebMailToContact.mdb"
@@ -583,7 +583,7 @@ Module Module1
 4:
             LogFileName = System.AppDomain.CurrentDomain.BaseDirectory
 5:
-            LogFileName = LogFileName.Substring(0, LogFileName.LastIndexOf("\"))
+            LogFileName = LogFileName.Substring(0, LogFileName.LastIndexOf(IO.Path.DirectorySeparatorChar))
 6:
             If Dir(LogFileName & "\WebMail2Contact.dll") = "" Then
 7:

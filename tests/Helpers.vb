@@ -2,6 +2,13 @@
 
 ''' <summary>Points Mono's registry at a temporary folder and empties the add-in's keys.</summary>
 Public Module Helpers
+    ''' <summary>Under Mono, xunit's AppDomain has an ApplicationBase without the trailing separator
+    ''' that .NET (and so Outlook) gives it; the add-in's code cuts its folder at that separator.</summary>
+    Sub New()
+        Dim setup = CType(GetType(AppDomain).GetProperty("SetupInformationNoCopy", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(AppDomain.CurrentDomain), AppDomainSetup)
+        If Not setup.ApplicationBase.EndsWith("/") Then setup.ApplicationBase &= "/"
+    End Sub
+
     Public Sub FreshRegistry()
         If Environment.GetEnvironmentVariable("MONO_REGISTRY_PATH") Is Nothing Then
             Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", IO.Path.Combine(IO.Path.GetTempPath(), "wm2c-registry-" & Process.GetCurrentProcess().Id))
@@ -12,5 +19,50 @@ Public Module Helpers
 
     Public Function RegValue(ByVal key As String, ByVal name As String) As Object
         Return Microsoft.Win32.Registry.GetValue(key, name, Nothing)
+    End Function
+End Module
+
+''' <summary>The profiles database beside the add-in, reached through the add-in's own TableAdapter.</summary>
+Public Module Database
+    Public Sub EmptyDatabase()
+        FreshRegistry()
+        Dim adapter As New WebMail2ContactDataSetTableAdapters.FieldMappingsTableAdapter
+        Dim table As New WebMail2ContactDataSet.FieldMappingsDataTable
+        adapter.Fill(table)
+        For Each row As DataRow In table.Rows
+            row.Delete()
+        Next
+        adapter.Update(table)
+    End Sub
+
+    ''' <summary>Arguments for a positional Insert/Update: each column's value is tag & ":" & column
+    ''' (UseSenderEmail True); the Original_ ones take the originals' tag.</summary>
+    Public Function PositionalArgs(ByVal method As String, ByVal tag As String, Optional ByVal originalTag As String = "") As Object()
+        Dim parameters = GetType(WebMail2ContactDataSetTableAdapters.FieldMappingsTableAdapter).GetMethods().First(Function(m) m.Name = method AndAlso m.GetParameters().Length > 1).GetParameters()
+        Return parameters.Select(Function(p) As Object
+                                     Dim useTag As String = If(p.Name.StartsWith("Original_"), originalTag, tag)
+                                     If p.ParameterType Is GetType(Boolean) Then Return True
+                                     Return useTag & ":" & p.Name.Replace("Original_", "")
+                                 End Function).ToArray()
+    End Function
+
+    Public Function CallPositional(ByVal method As String, ByVal args As Object()) As Integer
+        Dim adapter As New WebMail2ContactDataSetTableAdapters.FieldMappingsTableAdapter
+        Dim info = GetType(WebMail2ContactDataSetTableAdapters.FieldMappingsTableAdapter).GetMethods().First(Function(m) m.Name = method AndAlso m.GetParameters().Length > 1)
+        Return CInt(info.Invoke(adapter, args))
+    End Function
+
+    Public Function OnlyRow() As WebMail2ContactDataSet.FieldMappingsRow
+        Dim table = StoredRows()
+        Assert.Equal(1, table.Count)
+        Return table(0)
+    End Function
+
+    Public Function StoredRows() As WebMail2ContactDataSet.FieldMappingsDataTable
+        Dim table As New WebMail2ContactDataSet.FieldMappingsDataTable
+        Dim adapter As New WebMail2ContactDataSetTableAdapters.FieldMappingsTableAdapter
+        adapter.ClearBeforeFill = True
+        adapter.Fill(table)
+        Return table
     End Function
 End Module
