@@ -66,3 +66,42 @@ Public Module Database
         Return table
     End Function
 End Module
+
+''' <summary>Starts the add-in as the host example does, and finds and closes its windows.</summary>
+Public Module Host
+    Public Function StartAddin() As AddinModule
+        CloseAllForms()
+        Dim addin As New AddinModule()
+        addin.Startup(New Interop.Outlook.Application())
+        Pump()
+        Return addin
+    End Function
+
+    Public Sub Pump(Optional ByVal milliseconds As Integer = 200)
+        Dim until As Date = Date.Now.AddMilliseconds(milliseconds)
+        Do
+            Windows.Forms.Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop While Date.Now < until
+    End Sub
+
+    Public Function OpenForm(Of T As Windows.Forms.Form)() As T
+        Return Windows.Forms.Application.OpenForms.OfType(Of T)().FirstOrDefault()
+    End Function
+
+    Public Sub CloseAllForms()
+        For Each form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form)().ToList()
+            form.Close()
+        Next
+        Pump(50)
+    End Sub
+
+    Public Sub ClickOn(ByVal control As Windows.Forms.Control)
+        GetType(Windows.Forms.Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+        Pump()
+    End Sub
+
+    Public Sub StampWKID(ByVal key As String, ByVal day As Date)
+        Microsoft.Win32.Registry.SetValue(key, "WKID", Crypt(CStr(DateValue(day)), ConApp))
+    End Sub
+End Module
