@@ -10,18 +10,88 @@ Partial Public Class fmConfig
     ''' pushes the current row into the dataset, and only then does Update write the changed rows.
     ''' Skipping either of the first two steps can drop the last edit.
     ''' </summary>
-    Private Sub FieldMappingsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' The numeric labels 2, 3 and 4 on the steps are what Erl() reports, so the log shows
+    Private Sub FieldMappingsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click
+        ' The numeric labels 2 to 5 on the steps are what Erl() reports, so the log shows
         ' which step failed. Without labels Erl() gives 0.
         Try
 2:          Me.Validate()
 3:          Me.FieldMappingsBindingSource1.EndEdit()
 4:          Me.FieldMappingsTableAdapter.Update(Me.WebMail2ContactDataSet.FieldMappings)
+            ' GetRegData reads this value at start-up, so the splash stops asking for options.
+5:          My.Computer.Registry.SetValue(RegistryRegKey, "DefaultsSet", "1")
 
         Catch ex As Exception
             ' Errors are only logged and not rethrown, so the user sees no message and the window
             ' stays open. GetCurrentMethod().Name puts this handler's name in the log line.
             WriteLogFile("Error Sub: " & System.Reflection.MethodBase.GetCurrentMethod().Name & ", Message: " & ex.Message & ",  ERL: " & Erl(), True)
         End Try
+    End Sub
+
+    Private Sub fmConfig_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            AddHandler Me.UseSenderEmailCheckBox.DataBindings("CheckState").Format, AddressOf UseSenderEmailCheckBox_Format
+            Me.FieldMappingsTableAdapter.Fill(Me.WebMail2ContactDataSet.FieldMappings)
+            Me.tbTrialDaysLeft.Text = TrialDaysLeft & " Day" & IIf(TrialDaysLeft = 1, "", "s") & " left in the trial."
+            FormLoading = False
+        Catch ex As Exception
+            WriteLogFile("Error Sub: " & System.Reflection.MethodBase.GetCurrentMethod().Name & ", Message: " & ex.Message & ",  ERL: " & Erl(), True)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Turns the stored Boolean into the check box's CheckState, which Mono's Binding does not do by
+    ''' itself as .NET's does.
+    ''' </summary>
+    Private Sub UseSenderEmailCheckBox_Format(ByVal sender As Object, ByVal e As System.Windows.Forms.ConvertEventArgs)
+        If TypeOf e.Value Is Boolean Then e.Value = IIf(CBool(e.Value), CheckState.Checked, CheckState.Unchecked)
+    End Sub
+
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        FieldMappingsBindingNavigatorSaveItem_Click(sender, e)
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Close()
+    End Sub
+
+    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Runs before the navigator adds the row, so the new profile gets its UseSenderEmail from the
+    ''' column default (LoadVars reads it as a Boolean) and the focus waits in the Profile Name box.
+    ''' </summary>
+    Private Sub BindingNavigatorAddNewItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem1.Click
+        Me.WebMail2ContactDataSet.FieldMappings.UseSenderEmailColumn.DefaultValue = False
+        Me.ProfileNameTextBox.Focus()
+    End Sub
+
+    Private Sub BindingNavigatorDeleteItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem1.Click
+        Me.FieldMappingsBindingSource1.RemoveCurrent()
+    End Sub
+
+    Private Sub SeekToolStripTextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeekToolStripTextBox1.TextChanged
+        If Me.SeekToolStripTextBox1.Text = "" Then Exit Sub
+        For i As Integer = 0 To Me.FieldMappingsBindingSource1.Count - 1
+            If CType(Me.FieldMappingsBindingSource1(i), DataRowView)("ProfileName").ToString.StartsWith(Me.SeekToolStripTextBox1.Text, StringComparison.CurrentCultureIgnoreCase) Then
+                Me.FieldMappingsBindingSource1.Position = i
+                Exit For
+            End If
+        Next
+    End Sub
+
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        Me.SeekToolStripTextBox1.Text = ""
+    End Sub
+
+    ''' <summary>
+    ''' An empty Registration Code counts as unregistered everywhere else, so it is refused here too.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If Me.TBRegCode.Text <> "" AndAlso ValidateRegistration(Me.TBFname.Text, Me.TBMI.Text, Me.TBLName.Text, Me.TBEmail.Text, Me.TBRegCode.Text, True) Then
+            MsgBox("Thank you for registering WebMail2Contact.")
+        Else
+            MsgBox("The registration information is not valid.")
+        End If
     End Sub
 End Class

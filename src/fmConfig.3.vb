@@ -26,4 +26,19 @@ Partial Public Class fmConfig
     Private Sub tbTrialDaysLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbTrialDaysLeft.Click
 
     End Sub
+    Private Sub Label23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label23.Click
+
+    End Sub
+    Private Sub Label25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label25.Click
+
+    End Sub
+    Private Sub Label26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label26.Click
+
+    End Sub
+    Private Sub TBFname_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBFname.TextChanged
+
+    End Sub
+    Private Sub TBLName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBLName.TextChanged
+
+    End Sub
 End Class

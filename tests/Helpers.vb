@@ -105,3 +105,45 @@ Public Module Host
         Microsoft.Win32.Registry.SetValue(key, "WKID", Crypt(CStr(DateValue(day)), ConApp))
     End Sub
 End Module
+
+''' <summary>Drives the options window as a user does.</summary>
+Public Module Options
+    Public Function OpenOptions() As fmConfig
+        StartAddin().CommandBars()(0).Controls(0).PerformClick()
+        Pump()
+        Return OpenForm(Of fmConfig)()
+    End Function
+
+    ''' <summary>Types into a bound box and leaves it, which writes the value to the profile.</summary>
+    Public Sub TypeInto(ByVal box As Windows.Forms.Control, ByVal text As String)
+        ShowTabOf(box)
+        box.Text = text
+        box.DataBindings(0).WriteValue()
+    End Sub
+
+    Public Sub ShowTabOf(ByVal control As Windows.Forms.Control)
+        Dim parent = control.Parent
+        Do While parent IsNot Nothing
+            If TypeOf parent Is Windows.Forms.TabPage Then CType(parent.Parent, Windows.Forms.TabControl).SelectedTab = CType(parent, Windows.Forms.TabPage)
+            parent = parent.Parent
+        Loop
+    End Sub
+
+    ''' <summary>Clicks, answers the message box that follows and returns its text.</summary>
+    Public Function ClickAndReadMessageBox(ByVal button As Windows.Forms.Button) As String
+        Dim message As String = Nothing
+        Dim timer As New Windows.Forms.Timer() With {.Interval = 200}
+        AddHandler timer.Tick, Sub(sender, e)
+                                   Dim box = Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form)().FirstOrDefault(Function(f) f.GetType().Name.Contains("MessageBox"))
+                                   If box Is Nothing Then Exit Sub
+                                   timer.Stop()
+                                   message = String.Join("|", box.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) CStr(f.GetValue(box))))
+                                   box.Close()
+                               End Sub
+        timer.Start()
+        ShowTabOf(button)
+        button.PerformClick()
+        Pump()
+        Return message
+    End Function
+End Module

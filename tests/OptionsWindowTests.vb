@@ -1,0 +1,100 @@
+Public Class OptionsWindowTests
+    Implements IDisposable
+
+    Public Sub New()
+        EmptyDatabase()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAllForms()
+    End Sub
+
+    <Fact>
+    Public Sub OpeningShowsTheStoredProfilesAndTheTrialDays()
+        CallPositional("Insert", PositionalArgs("Insert", "A"))
+        CallPositional("Insert", PositionalArgs("Insert", "B"))
+        Dim frm = OpenOptions()
+        Assert.Equal(2, frm.FieldMappingsBindingSource1.Count)
+        Assert.Equal("of 2", frm.BindingNavigatorCountItem1.Text.Trim())
+        Assert.EndsWith(":ProfileName", frm.ProfileNameTextBox.Text)
+        Assert.Equal("14 Days left in the trial.", frm.tbTrialDaysLeft.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AddEditAndDeleteAProfileThenSave()
+        Dim frm = OpenOptions()
+        frm.BindingNavigatorAddNewItem1.PerformClick()
+        TypeInto(frm.ProfileNameTextBox, "Web form")
+        TypeInto(frm.SubjectTextBox, "Contact request")
+        frm.SaveToolStripButton.PerformClick()
+        Dim row = OnlyRow()
+        Assert.Equal("Contact request", row.Subject)
+        Assert.False(row.UseSenderEmail)
+        LoadVars()
+        Assert.Equal({"Web form"}, ProfileName)
+        Assert.Equal("1", RegValue(RegistryRegKey, "DefaultsSet"))
+
+        TypeInto(frm.CityTextBox1, "Springfield")
+        frm.UseSenderEmailCheckBox.Checked = True
+        frm.UseSenderEmailCheckBox.DataBindings(0).WriteValue()
+        frm.SaveToolStripButton.PerformClick()
+        Assert.Equal("Springfield", OnlyRow().City)
+        Assert.True(OnlyRow().UseSenderEmail)
+
+        frm.BindingNavigatorDeleteItem1.PerformClick()
+        frm.SaveToolStripButton.PerformClick()
+        Assert.Equal(0, StoredRows().Count)
+    End Sub
+
+    <Fact>
+    Public Sub OkSavesAndClosesCancelDiscards()
+        Dim frm = OpenOptions()
+        frm.BindingNavigatorAddNewItem1.PerformClick()
+        TypeInto(frm.ProfileNameTextBox, "Kept")
+        frm.OK_Button.PerformClick()
+        Assert.Null(OpenForm(Of fmConfig)())
+        Assert.Equal("Kept", OnlyRow().ProfileName)
+
+        frm = OpenOptions()
+        frm.BindingNavigatorAddNewItem1.PerformClick()
+        TypeInto(frm.ProfileNameTextBox, "Dropped")
+        frm.Cancel_Button.PerformClick()
+        Assert.Null(OpenForm(Of fmConfig)())
+        Assert.Equal("Kept", OnlyRow().ProfileName)
+    End Sub
+
+    <Fact>
+    Public Sub FindMovesToTheMatchingProfileAndClearFindEmptiesTheBox()
+        For Each tag In {"Alpha", "Beta", "Gamma"}
+            CallPositional("Insert", PositionalArgs("Insert", tag))
+        Next
+        Dim frm = OpenOptions()
+        frm.SeekToolStripTextBox1.Text = "ga"
+        Assert.Equal("Gamma:ProfileName", frm.ProfileNameTextBox.Text)
+        frm.ToolStripButton1.PerformClick()
+        Assert.Equal("", frm.SeekToolStripTextBox1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SubmitRegistrationRefusesAWrongCodeAndEmptyBoxes()
+        Dim frm = OpenOptions()
+        Assert.Contains("not valid", ClickAndReadMessageBox(frm.Button1))
+        frm.TBFname.Text = "John"
+        frm.TBLName.Text = "Smith"
+        frm.TBEmail.Text = "john@example.com"
+        frm.TBRegCode.Text = "not-a-code"
+        Assert.Contains("not valid", ClickAndReadMessageBox(frm.Button1))
+        Assert.Null(RegValue(RegistryRegKey, "RegCode"))
+        Assert.Null(RegValue(RegistryRegKey, "FName"))
+    End Sub
+
+    <Fact>
+    Public Sub AfterASaveANewStartShowsTheStandardMessage()
+        Dim frm = OpenOptions()
+        frm.BindingNavigatorAddNewItem1.PerformClick()
+        TypeInto(frm.ProfileNameTextBox, "Web form")
+        frm.SaveToolStripButton.PerformClick()
+        StartAddin()
+        Assert.Equal("To purcahse WebMail2Contact click on the link below.", OpenForm(Of SplashScreen1)().lblDaysLeft.Text)
+    End Sub
+End Class
