@@ -30,12 +30,63 @@ Partial Public Class fmConfig
     Private Sub fmConfig_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             AddHandler Me.UseSenderEmailCheckBox.DataBindings("CheckState").Format, AddressOf UseSenderEmailCheckBox_Format
+            ' Trees and lists are filled before the profiles, so the first profile's folders and
+            ' mappings show.
+            FillFolderTree(Me.TreeFolderList.Nodes, gOutlook.GetNamespace("MAPI").Folders)
+            FillFolderTree(Me.TreeeMailFolderList.Nodes, gOutlook.GetNamespace("MAPI").Folders)
+            Dim Contact As Interop.Outlook.ContactItem = gOutlook.CreateItem(Interop.Outlook.OlItemType.olContactItem)
+            For Each Field As Interop.Outlook.ItemProperty In Contact.ItemProperties
+                For Each Box As ComboBox In New ComboBox() {Me.SubjectMappedToComboBox, Me.UserFieldOutlookMap1ComboBox, Me.UserFieldOutlookMap2ComboBox, Me.UserFieldOutlookMap3ComboBox, Me.UserFieldOutlookMap4ComboBox, Me.UserFieldOutlookMap5ComboBox, Me.UserFieldOutlookMap6ComboBox, Me.UserFieldOutlookMap7ComboBox, Me.UserFieldOutlookMap8ComboBox, Me.UserFieldOutlookMap9ComboBox, Me.UserFieldOutlookMap0ComboBox}
+                    Box.Items.Add(Field.Name)
+                Next
+            Next
             Me.FieldMappingsTableAdapter.Fill(Me.WebMail2ContactDataSet.FieldMappings)
             Me.tbTrialDaysLeft.Text = TrialDaysLeft & " Day" & IIf(TrialDaysLeft = 1, "", "s") & " left in the trial."
             FormLoading = False
         Catch ex As Exception
             WriteLogFile("Error Sub: " & System.Reflection.MethodBase.GetCurrentMethod().Name & ", Message: " & ex.Message & ",  ERL: " & Erl(), True)
         End Try
+    End Sub
+
+    ''' <summary>Adds each folder as a node keyed by its EntryID, with the folder in its Tag.</summary>
+    Private Sub FillFolderTree(ByVal Nodes As TreeNodeCollection, ByVal Folders As Interop.Outlook.Folders)
+        For Each Folder As Interop.Outlook.MAPIFolder In Folders
+            Dim Node As TreeNode = Nodes.Add(Folder.EntryID, Folder.Name)
+            Node.Tag = Folder
+            FillFolderTree(Node.Nodes, Folder.Folders)
+        Next
+    End Sub
+
+    Private Sub TreeFolderList_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeFolderList.AfterSelect
+        StoreFolder(e.Node.Tag, Me.ContactFolderNameTextBox, Me.ContactFolderEntryIDTextBox, Me.ContactFolderStoreIDTextBox)
+    End Sub
+
+    Private Sub TreeeMailFolderList_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeeMailFolderList.AfterSelect
+        StoreFolder(e.Node.Tag, Me.EMailFolderNameTextBox, Me.EMailFolderEntryIDTextBox, Me.EMailFolderStoreIDTextBox)
+    End Sub
+
+    ''' <summary>Stores the chosen folder in the current profile through the hidden bound boxes.</summary>
+    Private Sub StoreFolder(ByVal Folder As Interop.Outlook.MAPIFolder, ByVal NameBox As TextBox, ByVal EntryIDBox As TextBox, ByVal StoreIDBox As TextBox)
+        If Me.FieldMappingsBindingSource1.Current Is Nothing OrElse EntryIDBox.Text = Folder.EntryID Then Exit Sub
+        EntryIDBox.Text = Folder.EntryID
+        EntryIDBox.DataBindings(0).WriteValue()
+        StoreIDBox.Text = Folder.StoreID
+        StoreIDBox.DataBindings(0).WriteValue()
+        NameBox.Text = Folder.Name
+        NameBox.DataBindings(0).WriteValue()
+    End Sub
+
+    ''' <summary>The trees follow the profile shown: they select the folders it stores.</summary>
+    Private Sub ContactFolderNameTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContactFolderNameTextBox.TextChanged
+        Dim Row As DataRowView = Me.FieldMappingsBindingSource1.Current
+        If Row Is Nothing Then Exit Sub
+        SelectFolder(Me.TreeFolderList, Row("ContactFolderEntryID").ToString)
+        SelectFolder(Me.TreeeMailFolderList, Row("eMailFolderEntryID").ToString)
+    End Sub
+
+    Private Sub SelectFolder(ByVal Tree As TreeView, ByVal EntryID As String)
+        Dim Found() As TreeNode = Tree.Nodes.Find(EntryID, True)
+        If Found.Length > 0 Then Tree.SelectedNode = Found(0) Else Tree.SelectedNode = Nothing
     End Sub
 
     ''' <summary>

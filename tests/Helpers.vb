@@ -72,9 +72,18 @@ Public Module Host
     Public Function StartAddin() As AddinModule
         CloseAllForms()
         Dim addin As New AddinModule()
-        addin.Startup(New Interop.Outlook.Application())
+        addin.Startup(SampleOutlook())
         Pump()
         Return addin
+    End Function
+
+    ''' <summary>The host example's Outlook: a store with Inbox and Contacts, a subfolder in each.</summary>
+    Public Function SampleOutlook() As Interop.Outlook.Application
+        Dim outlook As New Interop.Outlook.Application()
+        Dim store = outlook.GetNamespace("MAPI").Folders.Add("Personal Folders")
+        store.Folders.Add("Inbox").Folders.Add("Web Forms")
+        store.Folders.Add("Contacts").Folders.Add("Customers")
+        Return outlook
     End Function
 
     Public Sub Pump(Optional ByVal milliseconds As Integer = 200)

@@ -14,6 +14,9 @@ Public Module Program
     Public Sub RunOutlook()
         Application.EnableVisualStyles()
         Dim outlook As New Interop.Outlook.Application()
+        Dim store As Interop.Outlook.MAPIFolder = outlook.GetNamespace("MAPI").Folders.Add("Personal Folders")
+        store.Folders.Add("Inbox").Folders.Add("Web Forms")
+        store.Folders.Add("Contacts").Folders.Add("Customers")
         Dim addin As New WebMail2Contact.AddinModule()
         Dim window As New Form() With {.Text = "Outlook", .Width = 480, .Height = 200}
         For Each bar As AddinExpress.MSO.ADXOlExplorerCommandBar In addin.CommandBars()
