@@ -42,7 +42,6 @@ Partial Public Class fmConfig
             Next
             Me.FieldMappingsTableAdapter.Fill(Me.WebMail2ContactDataSet.FieldMappings)
             Me.tbTrialDaysLeft.Text = TrialDaysLeft & " Day" & IIf(TrialDaysLeft = 1, "", "s") & " left in the trial."
-            FormLoading = False
         Catch ex As Exception
             WriteLogFile("Error Sub: " & System.Reflection.MethodBase.GetCurrentMethod().Name & ", Message: " & ex.Message & ",  ERL: " & Erl(), True)
         End Try

@@ -3,16 +3,17 @@
 ''' <summary>Points Mono's registry at a temporary folder and empties the add-in's keys.</summary>
 Public Module Helpers
     ''' <summary>Under Mono, xunit's AppDomain has an ApplicationBase without the trailing separator
-    ''' that .NET (and so Outlook) gives it; the add-in's code cuts its folder at that separator.</summary>
+    ''' that .NET (and so Outlook) gives it; the add-in's code cuts its folder at that separator.
+    ''' Mono keeps the user's registry under $HOME/.mono/registry; the tests keep theirs in a
+    ''' temporary folder instead.</summary>
     Sub New()
         Dim setup = CType(GetType(AppDomain).GetProperty("SetupInformationNoCopy", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(AppDomain.CurrentDomain), AppDomainSetup)
         If Not setup.ApplicationBase.EndsWith("/") Then setup.ApplicationBase &= "/"
+        Dim keyHandler = GetType(Microsoft.Win32.Registry).Assembly.GetType("Microsoft.Win32.KeyHandler")
+        keyHandler.GetField("user_store", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, IO.Path.Combine(IO.Path.GetTempPath(), "wm2c-registry-" & Process.GetCurrentProcess().Id))
     End Sub
 
     Public Sub FreshRegistry()
-        If Environment.GetEnvironmentVariable("MONO_REGISTRY_PATH") Is Nothing Then
-            Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", IO.Path.Combine(IO.Path.GetTempPath(), "wm2c-registry-" & Process.GetCurrentProcess().Id))
-        End If
         Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("Software\VelvoraEnterprises", False)
         Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("SWSecurityKeys", False)
     End Sub
