@@ -157,3 +157,16 @@ Public Module Options
         Return message
     End Function
 End Module
+
+''' <summary>Each test starts on an empty database and a fresh registry, and closes its windows.</summary>
+Public MustInherit Class FormsTest
+    Implements IDisposable
+
+    Public Sub New()
+        EmptyDatabase()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAllForms()
+    End Sub
+End Class

@@ -1,13 +1,5 @@
 Public Class OptionsHostPartsTests
-    Implements IDisposable
-
-    Public Sub New()
-        EmptyDatabase()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        CloseAllForms()
-    End Sub
+    Inherits FormsTest
 
     Private Shared Function Paths(ByVal nodes As Windows.Forms.TreeNodeCollection) As IEnumerable(Of String)
         Return nodes.Cast(Of Windows.Forms.TreeNode)().SelectMany(Function(n) {n.FullPath}.Concat(Paths(n.Nodes)))

@@ -1,13 +1,5 @@
 Public Class OptionsWindowTests
-    Implements IDisposable
-
-    Public Sub New()
-        EmptyDatabase()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        CloseAllForms()
-    End Sub
+    Inherits FormsTest
 
     <Fact>
     Public Sub OpeningShowsTheStoredProfilesAndTheTrialDays()
