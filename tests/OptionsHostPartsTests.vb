@@ -32,6 +32,11 @@ Public Class OptionsHostPartsTests
         frm.FieldMappingsBindingSource1.MovePrevious()
         Assert.Same(contacts, frm.TreeFolderList.SelectedNode)
         Assert.Same(webForms, frm.TreeeMailFolderList.SelectedNode)
+
+        frm.Close()
+        frm = OpenOptions()
+        Assert.Equal(contacts.FullPath, frm.TreeFolderList.SelectedNode?.FullPath)
+        Assert.Equal(webForms.FullPath, frm.TreeeMailFolderList.SelectedNode?.FullPath)
     End Sub
 
     <Fact>

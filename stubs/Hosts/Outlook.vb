@@ -1,7 +1,7 @@
 ' Stand-in for the Outlook object model (Interop.Outlook). Outlook is a Windows COM program; only
-' the members this project calls are here. It keeps a folder tree in memory (each folder with a
-' unique EntryID and its store's StoreID), and a new contact item lists a plain set of Outlook's
-' contact field names.
+' the members this project calls are here. It keeps a folder tree in memory (each folder's EntryID
+' is its path from the store, its StoreID the store's name, so both stay the same from one start to
+' the next), and a new contact item lists a plain set of Outlook's contact field names.
 Namespace Interop.Outlook
 
     Public Enum OlItemType
@@ -44,7 +44,7 @@ Namespace Interop.Outlook
 
         ''' <summary>Adds a folder; at the session's top level the new folder is a store.</summary>
         Public Function Add(ByVal name As String) As MAPIFolder
-            Dim folder As New MAPIFolder(name, If(_parent Is Nothing, Nothing, _parent.StoreID))
+            Dim folder As New MAPIFolder(name, _parent)
             _items.Add(folder)
             Return folder
         End Function
@@ -55,10 +55,10 @@ Namespace Interop.Outlook
     End Class
 
     Public Class MAPIFolder
-        Friend Sub New(ByVal name As String, ByVal storeID As String)
+        Friend Sub New(ByVal name As String, ByVal parent As MAPIFolder)
             Me.Name = name
-            Me.EntryID = Guid.NewGuid().ToString("N").ToUpperInvariant()
-            Me.StoreID = If(storeID, Guid.NewGuid().ToString("N").ToUpperInvariant())
+            Me.EntryID = If(parent Is Nothing, name, parent.EntryID & "\" & name)
+            Me.StoreID = If(parent Is Nothing, name, parent.StoreID)
             Me.Folders = New Folders(Me)
         End Sub
 
