@@ -15,6 +15,8 @@ Partial Public Class fmConfig
         ' which step failed. Without labels Erl() gives 0.
         Try
 2:          Me.Validate()
+            ' Mono's Validate does nothing, so the box still being typed in writes its value itself.
+            If Me.ActiveControl IsNot Nothing Then For Each Bound As Binding In Me.ActiveControl.DataBindings : Bound.WriteValue() : Next
 3:          Me.FieldMappingsBindingSource1.EndEdit()
 4:          Me.FieldMappingsTableAdapter.Update(Me.WebMail2ContactDataSet.FieldMappings)
             ' GetRegData reads this value at start-up, so the splash stops asking for options.
@@ -30,6 +32,8 @@ Partial Public Class fmConfig
     Private Sub fmConfig_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             AddHandler Me.UseSenderEmailCheckBox.DataBindings("CheckState").Format, AddressOf UseSenderEmailCheckBox_Format
+            ' Mono lays the Find Profile box out at its preferred width, 0, unless it has a minimum.
+            Me.SeekToolStripTextBox1.TextBox.MinimumSize = New Size(100, 0)
             ' Trees and lists are filled before the profiles, so the first profile's folders and
             ' mappings show.
             FillFolderTree(Me.TreeFolderList.Nodes, gOutlook.GetNamespace("MAPI").Folders)
@@ -110,10 +114,12 @@ Partial Public Class fmConfig
     ''' <summary>
     ''' Runs before the navigator adds the row, so the new profile gets its UseSenderEmail from the
     ''' column default (LoadVars reads it as a Boolean) and the focus waits in the Profile Name box.
+    ''' Mono's AddNew leaves the position where it was, so the move to the new row is queued.
     ''' </summary>
     Private Sub BindingNavigatorAddNewItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem1.Click
         Me.WebMail2ContactDataSet.FieldMappings.UseSenderEmailColumn.DefaultValue = False
         Me.ProfileNameTextBox.Focus()
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.FieldMappingsBindingSource1.MoveLast))
     End Sub
 
     Private Sub BindingNavigatorDeleteItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem1.Click

@@ -124,11 +124,12 @@ Public Module Options
         Return OpenForm(Of fmConfig)()
     End Function
 
-    ''' <summary>Types into a bound box and leaves it, which writes the value to the profile.</summary>
+    ''' <summary>Clicks into a box and types, as a user does: the value reaches the profile when the
+    ''' focus moves on or Save is clicked.</summary>
     Public Sub TypeInto(ByVal box As Windows.Forms.Control, ByVal text As String)
         ShowTabOf(box)
+        box.Focus()
         box.Text = text
-        box.DataBindings(0).WriteValue()
     End Sub
 
     Public Sub ShowTabOf(ByVal control As Windows.Forms.Control)

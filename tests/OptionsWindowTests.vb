@@ -14,28 +14,34 @@ Public Class OptionsWindowTests
 
     <Fact>
     Public Sub AddEditAndDeleteAProfileThenSave()
+        CallPositional("Insert", PositionalArgs("Insert", "Old"))
         Dim frm = OpenOptions()
         frm.BindingNavigatorAddNewItem1.PerformClick()
+        Pump()
+        Assert.Equal({"2", "of 2", ""}, {frm.BindingNavigatorPositionItem1.Text, frm.BindingNavigatorCountItem1.Text.Trim(), frm.ProfileNameTextBox.Text})
+        Assert.Same(frm.ProfileNameTextBox, frm.ActiveControl)
         TypeInto(frm.ProfileNameTextBox, "Web form")
         TypeInto(frm.SubjectTextBox, "Contact request")
         frm.SaveToolStripButton.PerformClick()
-        Dim row = OnlyRow()
+        Dim row = StoredRows().FindByProfileName("Web form")
         Assert.Equal("Contact request", row.Subject)
         Assert.False(row.UseSenderEmail)
+        Assert.Equal("Old:Subject", StoredRows().FindByProfileName("Old:ProfileName").Subject)
         LoadVars()
-        Assert.Equal({"Web form"}, ProfileName)
+        Assert.Equal({"Old:ProfileName", "Web form"}, ProfileName)
         Assert.Equal("1", RegValue(RegistryRegKey, "DefaultsSet"))
 
         TypeInto(frm.CityTextBox1, "Springfield")
+        frm.UseSenderEmailCheckBox.Focus()
         frm.UseSenderEmailCheckBox.Checked = True
-        frm.UseSenderEmailCheckBox.DataBindings(0).WriteValue()
         frm.SaveToolStripButton.PerformClick()
-        Assert.Equal("Springfield", OnlyRow().City)
-        Assert.True(OnlyRow().UseSenderEmail)
+        row = StoredRows().FindByProfileName("Web form")
+        Assert.Equal("Springfield", row.City)
+        Assert.True(row.UseSenderEmail)
 
         frm.BindingNavigatorDeleteItem1.PerformClick()
         frm.SaveToolStripButton.PerformClick()
-        Assert.Equal(0, StoredRows().Count)
+        Assert.Equal("Old:ProfileName", OnlyRow().ProfileName)
     End Sub
 
     <Fact>
@@ -61,6 +67,8 @@ Public Class OptionsWindowTests
             CallPositional("Insert", PositionalArgs("Insert", tag))
         Next
         Dim frm = OpenOptions()
+        Assert.Equal(100, frm.SeekToolStripTextBox1.Bounds.Width)
+        frm.SeekToolStripTextBox1.Focus()
         frm.SeekToolStripTextBox1.Text = "ga"
         Assert.Equal("Gamma:ProfileName", frm.ProfileNameTextBox.Text)
         frm.ToolStripButton1.PerformClick()
