@@ -100,6 +100,17 @@ Partial Public Class fmConfig
         If TypeOf e.Value Is Boolean Then e.Value = IIf(CBool(e.Value), CheckState.Checked, CheckState.Unchecked)
     End Sub
 
+    ''' <summary>
+    ''' Each End of Field Text box shows while its marker reads "Specific Text". The Primary Data
+    ''' markers are lists (Mono raises no TextChanged when their choice changes); the Other Data ones
+    ''' can be typed in.
+    ''' </summary>
+    Private Sub AttribComboBox_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NameAttribComboBox.SelectedIndexChanged, EMailAttribComboBox.SelectedIndexChanged, Address1AttribComboBox.SelectedIndexChanged, Address2AttribComboBox.SelectedIndexChanged, CityAttribComboBox.SelectedIndexChanged, StateAttribComboBox.SelectedIndexChanged, ZipAttribComboBox.SelectedIndexChanged, PhoneAttribComboBox.SelectedIndexChanged, CommentsAttribComboBox.SelectedIndexChanged, UserFieldOutlookMap0AttribComboBox.TextChanged, UserFieldOutlookMap1AttribComboBox.TextChanged, UserFieldOutlookMap2AttribComboBox.TextChanged, UserFieldOutlookMap3AttribComboBox.TextChanged, UserFieldOutlookMap4AttribComboBox.TextChanged, UserFieldOutlookMap5AttribComboBox.TextChanged, UserFieldOutlookMap6AttribComboBox.TextChanged, UserFieldOutlookMap7AttribComboBox.TextChanged, UserFieldOutlookMap8AttribComboBox.TextChanged, UserFieldOutlookMap9AttribComboBox.TextChanged
+        Dim Marker As ComboBox = sender
+        Me.Controls.Find(Marker.Name.Replace("AttribComboBox", "EOSTextTextBox").Replace("EMailEOS", "EMailAttribEOS"), True)(0).Visible = (Marker.Text = "Specific Text")
+        Me.ODEOSText.Visible = Me.tabOtherFields.Controls.OfType(Of ComboBox)().Any(Function(Box) Box.Name.EndsWith("AttribComboBox") AndAlso Box.Text = "Specific Text")
+    End Sub
+
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         FieldMappingsBindingNavigatorSaveItem_Click(sender, e)
         Me.DialogResult = System.Windows.Forms.DialogResult.OK

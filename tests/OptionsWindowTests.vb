@@ -45,6 +45,32 @@ Public Class OptionsWindowTests
     End Sub
 
     <Fact>
+    Public Sub EndOfFieldTextBoxesShowWhileTheirMarkerReadsSpecificText()
+        CallPositional("Insert", PositionalArgs("Insert", "A"))
+        Dim args = PositionalArgs("Insert", "B")
+        args(Array.IndexOf(args, "B:UserFieldOutlookMap3Attrib")) = "Specific Text"
+        CallPositional("Insert", args)
+        Dim frm = OpenOptions()
+        ShowTabOf(frm.NameAttribComboBox)
+        Assert.False(frm.NameEOSTextTextBox.Visible)
+        frm.NameAttribComboBox.Focus()
+        frm.NameAttribComboBox.SelectedItem = "Specific Text"
+        Assert.True(frm.NameEOSTextTextBox.Visible)
+        TypeInto(frm.NameEOSTextTextBox, "Phone:")
+        frm.SaveToolStripButton.PerformClick()
+        Dim row = StoredRows().FindByProfileName("A:ProfileName")
+        Assert.Equal({"Specific Text", "Phone:"}, {row.NameAttrib, row.NameEOSText})
+        frm.NameAttribComboBox.SelectedItem = "End of Line"
+        Assert.False(frm.NameEOSTextTextBox.Visible)
+
+        ShowTabOf(frm.UserFieldOutlookMap3EOSTextTextBox)
+        Assert.False(frm.ODEOSText.Visible)
+        frm.BindingNavigatorMoveNextItem1.PerformClick()
+        Assert.True(frm.UserFieldOutlookMap3EOSTextTextBox.Visible)
+        Assert.True(frm.ODEOSText.Visible)
+    End Sub
+
+    <Fact>
     Public Sub OkSavesAndClosesCancelDiscards()
         Dim frm = OpenOptions()
         frm.BindingNavigatorAddNewItem1.PerformClick()
