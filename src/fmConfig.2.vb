@@ -16,7 +16,11 @@ Partial Public Class fmConfig
         Try
 2:          Me.Validate()
             ' Mono's Validate does nothing, so the box still being typed in writes its value itself.
-            If Me.ActiveControl IsNot Nothing Then For Each Bound As Binding In Me.ActiveControl.DataBindings : Bound.WriteValue() : Next
+            If Me.ActiveControl IsNot Nothing Then
+                For Each Bound As Binding In Me.ActiveControl.DataBindings
+                    Bound.WriteValue()
+                Next
+            End If
 3:          Me.FieldMappingsBindingSource1.EndEdit()
 4:          Me.FieldMappingsTableAdapter.Update(Me.WebMail2ContactDataSet.FieldMappings)
             ' GetRegData reads this value at start-up, so the splash stops asking for options.
@@ -103,7 +107,7 @@ Partial Public Class fmConfig
     ''' <summary>
     ''' Each End of Field Text box shows while its marker reads "Specific Text". The Primary Data
     ''' markers are lists (Mono raises no TextChanged when their choice changes); the Other Data ones
-    ''' can be typed in.
+    ''' can be typed in. The e-mail box alone keeps "Attrib" in its name.
     ''' </summary>
     Private Sub AttribComboBox_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NameAttribComboBox.SelectedIndexChanged, EMailAttribComboBox.SelectedIndexChanged, Address1AttribComboBox.SelectedIndexChanged, Address2AttribComboBox.SelectedIndexChanged, CityAttribComboBox.SelectedIndexChanged, StateAttribComboBox.SelectedIndexChanged, ZipAttribComboBox.SelectedIndexChanged, PhoneAttribComboBox.SelectedIndexChanged, CommentsAttribComboBox.SelectedIndexChanged, UserFieldOutlookMap0AttribComboBox.TextChanged, UserFieldOutlookMap1AttribComboBox.TextChanged, UserFieldOutlookMap2AttribComboBox.TextChanged, UserFieldOutlookMap3AttribComboBox.TextChanged, UserFieldOutlookMap4AttribComboBox.TextChanged, UserFieldOutlookMap5AttribComboBox.TextChanged, UserFieldOutlookMap6AttribComboBox.TextChanged, UserFieldOutlookMap7AttribComboBox.TextChanged, UserFieldOutlookMap8AttribComboBox.TextChanged, UserFieldOutlookMap9AttribComboBox.TextChanged
         Dim Marker As ComboBox = sender
