@@ -15,10 +15,11 @@ Partial Public Class fmConfig
         ' which step failed. Without labels Erl() gives 0.
         Try
 2:          Me.Validate()
-            ' Mono's Validate does nothing, so the box still being typed in writes its value itself.
+            ' Mono's Validate does nothing, so the box still being typed in writes its value itself,
+            ' only when it holds a change, as .NET's Validate does (an empty box over a null is none).
             If Me.ActiveControl IsNot Nothing Then
                 For Each Bound As Binding In Me.ActiveControl.DataBindings
-                    Bound.WriteValue()
+                    If Bound.BindingManagerBase.Count > 0 AndAlso CallByName(Me.ActiveControl, Bound.PropertyName, CallType.Get) & "" <> Bound.BindingManagerBase.Current(Bound.BindingMemberInfo.BindingField) & "" Then Bound.WriteValue()
                 Next
             End If
 3:          Me.FieldMappingsBindingSource1.EndEdit()

@@ -20,6 +20,8 @@ Public Class OptionsWindowTests
         Pump()
         Assert.Equal({"2", "of 2", ""}, {frm.BindingNavigatorPositionItem1.Text, frm.BindingNavigatorCountItem1.Text.Trim(), frm.ProfileNameTextBox.Text})
         Assert.Same(frm.ProfileNameTextBox, frm.ActiveControl)
+        frm.SaveToolStripButton.PerformClick()
+        Assert.Equal("Old:Subject", OnlyRow().Subject)
         TypeInto(frm.ProfileNameTextBox, "Web form")
         TypeInto(frm.SubjectTextBox, "Contact request")
         frm.SaveToolStripButton.PerformClick()
