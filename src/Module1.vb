@@ -531,6 +531,9 @@ Module Module1
 8:
 
             DBPath = DBPath & "\WebMailToContact.mdb"
+            If Dir(DBPath) = "" Then
+                DBPath = "C:\Program Files\Velvora Enterprises\WebMail2Contact\WebMailToContact.mdb"
+            End If
 9:
             Dim ConnString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DBPath
 10:
@@ -617,7 +620,7 @@ Module Module1
             End Using
 21:
         Catch ex As Exception
-            WriteLogFile("Error Sub: " & System.Reflection.MethodBase.GetCurrentMethod.Name & ", Message: " & ex.Message & ",  ERL: " & Err.Erl, True)
+            System.Diagnostics.Trace.WriteLine("Error Sub: " & System.Reflection.MethodBase.GetCurrentMethod.Name & ", Message: " & ex.Message & ",  ERL: " & Err.Erl)
         End Try
     End Sub
     Public Function Crypt(ByRef TextToEncrypt, ByRef EncryptPassword) As String
@@ -719,7 +722,7 @@ Module Module1
 
         Dim DebugMode As String
         DebugMode = CType(My.Computer.Registry.GetValue(RegistrySettingsKey, "DebugMode", ""), String)
-        If DebugMode = "" Then
+        If DebugMode = "" Or DebugMode = "0" Then
             InDebugMode = False
             My.Computer.Registry.SetValue(RegistrySettingsKey, "DebugMode", "0")
         Else

@@ -8,6 +8,7 @@ Partial Class SplashScreen1
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If
+        If disposing Then Timer1.Dispose()
         MyBase.Dispose(disposing)
     End Sub
     Friend WithEvents Version As System.Windows.Forms.Label

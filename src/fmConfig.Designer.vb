@@ -2412,7 +2412,7 @@ Partial Class fmConfig
         '
         'HelpProvider1
         '
-        Me.HelpProvider1.HelpNamespace = "C:\Development\Outlook Addins\WebMail2Contact\WM2C.chm"
+        Me.HelpProvider1.HelpNamespace = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory, "WM2C.chm")
         '
         'FieldMappingsTableAdapter
         '

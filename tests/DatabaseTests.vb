@@ -80,5 +80,13 @@ Public Class DatabaseTests
         Assert.Equal(2, lines.Length)
         Assert.EndsWith("==>second line", lines(1))
         Assert.True(Date.TryParse(lines(0).Substring(0, lines(0).IndexOf("==>")), Nothing))
+        ' A log that can't be written (here a folder stands in its place) is given up, not retried.
+        IO.File.Delete(log)
+        IO.Directory.CreateDirectory(log)
+        Try
+            Assert.True(Threading.Tasks.Task.Run(Sub() WriteLogFile("third line", True)).Wait(10000))
+        Finally
+            IO.Directory.Delete(log)
+        End Try
     End Sub
 End Class

@@ -10,6 +10,7 @@ Public Class OptionsWindowTests
         Assert.Equal("of 2", frm.BindingNavigatorCountItem1.Text.Trim())
         Assert.EndsWith(":ProfileName", frm.ProfileNameTextBox.Text)
         Assert.Equal("14 Days left in the trial.", frm.tbTrialDaysLeft.Text)
+        Assert.Equal(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WM2C.chm"), frm.HelpProvider1.HelpNamespace)
     End Sub
 
     <Fact>
