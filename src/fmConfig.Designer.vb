@@ -148,7 +148,7 @@ Partial Class fmConfig
         Me.UserFieldName1TextBox1 = New System.Windows.Forms.TextBox
         Me.TabRegister = New System.Windows.Forms.TabPage
         Me.Button1 = New System.Windows.Forms.Button
-        Me.tbTrialDaysLeft = New System.Windows.Forms.Label
+        Me.lblTrialDaysLeft = New System.Windows.Forms.Label
         Me.TBMI = New System.Windows.Forms.TextBox
         Me.Label15 = New System.Windows.Forms.Label
         Me.TBRegCode = New System.Windows.Forms.TextBox
@@ -2021,7 +2021,7 @@ Partial Class fmConfig
         'TabRegister
         '
         Me.TabRegister.Controls.Add(Me.Button1)
-        Me.TabRegister.Controls.Add(Me.tbTrialDaysLeft)
+        Me.TabRegister.Controls.Add(Me.lblTrialDaysLeft)
         Me.TabRegister.Controls.Add(Me.TBMI)
         Me.TabRegister.Controls.Add(Me.Label15)
         Me.TabRegister.Controls.Add(Me.TBRegCode)
@@ -2049,15 +2049,15 @@ Partial Class fmConfig
         Me.Button1.TabIndex = 0
         Me.Button1.Text = "Submit Registration "
         '
-        'tbTrialDaysLeft
+        'lblTrialDaysLeft
         '
-        Me.tbTrialDaysLeft.AutoSize = True
-        Me.tbTrialDaysLeft.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.tbTrialDaysLeft.ForeColor = System.Drawing.SystemColors.ActiveCaption
-        Me.tbTrialDaysLeft.Location = New System.Drawing.Point(104, 13)
-        Me.tbTrialDaysLeft.Name = "tbTrialDaysLeft"
-        Me.tbTrialDaysLeft.Size = New System.Drawing.Size(0, 20)
-        Me.tbTrialDaysLeft.TabIndex = 25
+        Me.lblTrialDaysLeft.AutoSize = True
+        Me.lblTrialDaysLeft.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTrialDaysLeft.ForeColor = System.Drawing.SystemColors.ActiveCaption
+        Me.lblTrialDaysLeft.Location = New System.Drawing.Point(104, 13)
+        Me.lblTrialDaysLeft.Name = "lblTrialDaysLeft"
+        Me.lblTrialDaysLeft.Size = New System.Drawing.Size(0, 20)
+        Me.lblTrialDaysLeft.TabIndex = 25
         '
         'TBMI
         '

@@ -54,11 +54,7 @@ Partial Public Class fmConfig
     Friend WithEvents TBFname As System.Windows.Forms.TextBox
     Friend WithEvents Label26 As System.Windows.Forms.Label
     Friend WithEvents Button1 As System.Windows.Forms.Button
-    ''' <summary>
-    ''' Declared as a Label despite its prefix, so the remaining trial days are shown read-only and
-    ''' cannot be typed into.
-    ''' </summary>
-    Friend WithEvents tbTrialDaysLeft As System.Windows.Forms.Label
+    Friend WithEvents lblTrialDaysLeft As System.Windows.Forms.Label
 
     ''' <summary>
     ''' Starts True for every new instance, so code that tests it treats the form as still loading

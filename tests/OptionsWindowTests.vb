@@ -9,7 +9,7 @@ Public Class OptionsWindowTests
         Assert.Equal(2, frm.FieldMappingsBindingSource1.Count)
         Assert.Equal("of 2", frm.BindingNavigatorCountItem1.Text.Trim())
         Assert.EndsWith(":ProfileName", frm.ProfileNameTextBox.Text)
-        Assert.Equal("14 Days left in the trial.", frm.tbTrialDaysLeft.Text)
+        Assert.Equal("14 Days left in the trial.", frm.lblTrialDaysLeft.Text)
         Assert.Equal(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WM2C.chm"), frm.HelpProvider1.HelpNamespace)
     End Sub
 
