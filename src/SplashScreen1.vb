@@ -30,13 +30,11 @@ Public NotInheritable Class SplashScreen1
         If SWExpired Then
             lblDaysLeft.Text = ExpiredText
         ElseIf Not (DefaultsSet) Then
-            ApplicationTitle.Text = ApplicationTitle.Text
             ' With 1 day left this reads "1 Day left in the trial."; with 3, "3 Days left in the
             ' trial."
             lblNumDaysLeft.Text = TrialDaysLeft & " Day" & IIf(TrialDaysLeft = 1, "", "s") & " left in the trial."
             lblDaysLeft.Text = DefaultsMsg
         Else
-            ApplicationTitle.Text = ApplicationTitle.Text
             lblNumDaysLeft.Text = TrialDaysLeft & " Day" & IIf(TrialDaysLeft = 1, "", "s") & " left in the trial."
             lblDaysLeft.Text = StandardMsg
         End If

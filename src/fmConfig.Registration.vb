@@ -1,4 +1,3 @@
-Imports VB = Microsoft.VisualBasic
 Partial Public Class fmConfig
     Inherits System.Windows.Forms.Form
     ''' <summary>

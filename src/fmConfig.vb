@@ -1,9 +1,3 @@
-Imports System.Windows.Forms.ToolTip
-Imports System.Windows.Forms
-Imports System.ComponentModel
-Imports Microsoft.Win32
-Imports System.Runtime.InteropServices
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class fmConfig
     Inherits System.Windows.Forms.Form
@@ -55,12 +49,6 @@ Partial Public Class fmConfig
     Friend WithEvents Label26 As System.Windows.Forms.Label
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents lblTrialDaysLeft As System.Windows.Forms.Label
-
-    ''' <summary>
-    ''' Starts True for every new instance, so code that tests it treats the form as still loading
-    ''' until something sets it to False.
-    ''' </summary>
-    Dim FormLoading As Boolean = True
 
     ''' <summary>
     ''' InitializeComponent must run before any other code in the constructor; until it does, every
