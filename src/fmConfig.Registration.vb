@@ -22,7 +22,7 @@ Partial Public Class fmConfig
     ''' <summary>
     ''' Empty, so clicking never refreshes the trial-days count shown.
     ''' </summary>
-    Private Sub tbTrialDaysLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblTrialDaysLeft.Click
+    Private Sub lblTrialDaysLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblTrialDaysLeft.Click
 
     End Sub
     Private Sub Label23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label23.Click
